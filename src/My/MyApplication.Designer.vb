@@ -13,7 +13,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.Form1
+            Me.MainForm = My.Forms.Form3
         End Sub
     End Class
 End Namespace
